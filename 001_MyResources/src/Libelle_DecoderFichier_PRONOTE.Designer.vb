@@ -1,0 +1,107 @@
+Namespace My.Resources
+    
+    '''<summary>
+    '''  Une classe de ressource fortement typée destinée, entre autres, à la consultation des chaînes localisées.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Class Libelle_DecoderFichier_PRONOTE
+        
+        Private Shared resourceMan As Global.System.Resources.ResourceManager
+        
+        Private Shared resourceCulture As Global.System.Globalization.CultureInfo
+        
+        <Global.System.Diagnostics.CodeAnalysis.SuppressMessageAttribute("Microsoft.Performance", "CA1811:AvoidUncalledPrivateCode")>  _
+        Friend Sub New()
+            MyBase.New
+        End Sub
+        
+        '''<summary>
+        '''  Retourne l'instance ResourceManager mise en cache utilisée par cette classe.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("VELRELIA.Ressources.Libelle_DecoderFichier_PRONOTE", GetType(Libelle_DecoderFichier_PRONOTE).Assembly)
+                    resourceMan = temp
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Remplace la propriété CurrentUICulture du thread actuel pour toutes
+        '''  les recherches de ressources à l'aide de cette classe de ressource fortement typée.
+        '''</summary>
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Friend Shared Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = value
+            End Set
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_DATE_MVT() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_DATE_MVT", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_HEURE_MVT() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_HEURE_MVT", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_HEURE_RET() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_HEURE_RET", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_ID_ELEVE() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_ID_ELEVE", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_ID_MVT() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_ID_MVT", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_ID_PROF() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_ID_PROF", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_ID_SDEB() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_ID_SDEB", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_ID_SFIN() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_ID_SFIN", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_TRAITE() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_TRAITE", resourceCulture)
+            End Get
+        End Property
+        
+        Friend Shared ReadOnly Property PRONOTE_TYPE() As String
+            Get
+                Return ResourceManager.GetString("PRONOTE_TYPE", resourceCulture)
+            End Get
+        End Property
+    End Class
+End Namespace
