@@ -10,6 +10,16 @@ Public Class ResourceSetTests
     <InlineData("Libelle_RecapInstall")>
     <InlineData("Libelle_RemoteManager")>
     <InlineData("Message_RemoteManager")>
+    <InlineData("Libelle_DRC")>
+    <InlineData("Message_DRC")>
+    <InlineData("EtatMailable")>
+    <InlineData("Libelle_DecoderFichier_CreancesGFC")>
+    <InlineData("Libelle_DecoderFichier_EnteteCreancesGFC")>
+    <InlineData("Libelle_DecoderFichier_PRONOTE")>
+    <InlineData("Libelle_DecoderFichier_ROLMRE")>
+    <InlineData("Libelle_DecoderFichier_TG_BDF")>
+    <InlineData("Libelle_DecoderFichier_TG_GFC")>
+    <InlineData("Libelle_DecoderFichier_TG_SEPA")>
     Public Sub EveryLabelOfTheClassHasText(className As String)
         Dim labelClass = GetType(My.Resources.ChampsExport).Assembly.GetType("My.Resources." & className, True)
         Dim labels = labelClass.GetProperties(BindingFlags.NonPublic Or BindingFlags.Static).Where(Function(p) p.PropertyType Is GetType(String) AndAlso Not p.CanWrite).ToList()
