@@ -7,19 +7,18 @@ namespace WL
 {
     public class CWLDelegate_void_Trans_ErreurTransHandler_object_VELRELIA_ErreurTransEventArgs : WLangage.Runtime.Delegate
     {
-            private void fWLDelegate(System.Object p0, VELRELIA.ErreurTransEventArgs p1)
+            private void fWLDelegate(System.Object sender, VELRELIA.ErreurTransEventArgs e)
             {
                 using (WLangage.Runtime.Parameters parameters = this.CreateParameters ())
                 {
-                    parameters.AddParameter (p0);
-                    parameters.AddParameter (p1);
+                    parameters.AddParameter (sender);
+                    parameters.AddParameter (e);
                     this.Execute (parameters, null);
                 }
             }
             public override System.Object GetDelegate()
             {
-                System.Delegate delegateReturn = new VELRELIA.Trans.ErreurTransHandler (fWLDelegate);
-                return delegateReturn;
+                return new VELRELIA.Trans.ErreurTransHandler (fWLDelegate);
             }
     }
 }
@@ -27,19 +26,18 @@ namespace WL
 {
     public class CWLDelegate_void_Trans_TransHandler_object_VELRELIA_DriverPIC_TransEventArgs : WLangage.Runtime.Delegate
     {
-            private void fWLDelegate(System.Object p0, VELRELIA.DriverPIC.TransEventArgs p1)
+            private void fWLDelegate(System.Object sender, VELRELIA.DriverPIC.TransEventArgs e)
             {
                 using (WLangage.Runtime.Parameters parameters = this.CreateParameters ())
                 {
-                    parameters.AddParameter (p0);
-                    parameters.AddParameter (p1);
+                    parameters.AddParameter (sender);
+                    parameters.AddParameter (e);
                     this.Execute (parameters, null);
                 }
             }
             public override System.Object GetDelegate()
             {
-                System.Delegate delegateReturn = new VELRELIA.Trans.TransHandler (fWLDelegate);
-                return delegateReturn;
+                return new VELRELIA.Trans.TransHandler (fWLDelegate);
             }
     }
 }
