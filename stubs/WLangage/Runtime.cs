@@ -4,6 +4,7 @@
 // Execute calls that procedure with the values added to the parameters, in order.
 using System;
 using System.Collections.Generic;
+using System.Linq;
 
 namespace WLangage.Runtime
 {
@@ -26,7 +27,7 @@ namespace WLangage.Runtime
 
         protected object Execute(Parameters parameters, object context)
         {
-            Procedure(new List<object>(parameters.Values).ToArray());
+            Procedure(parameters.Values.ToArray());
             return null;
         }
 
